@@ -1,4 +1,11 @@
 Module formas
+    ''' <summary>
+    ''' Starts the program: shows the start screen and runs until it closes.
+    ''' </summary>
+    <STAThread()> Sub Main()
+        presentación()
+        System.Windows.Forms.Application.Run(inicio)
+    End Sub
     Sub presentación()
         inicio.Show()
     End Sub
