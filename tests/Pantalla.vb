@@ -37,7 +37,7 @@ Module Pantalla
                     For Each abierta As Form In Application.OpenForms.Cast(Of Form)().ToList()
                         If abierta.GetType().Name.Contains("MessageBoxForm") AndAlso abierta.Visible Then
                             textos.Add(CStr(abierta.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(abierta)))
-                            abierta.Close()
+                            abierta.DialogResult = DialogResult.OK
                         End If
                     Next
                 End Sub
