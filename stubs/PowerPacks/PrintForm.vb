@@ -28,12 +28,17 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Property
 
         ''' <summary>
-        ''' Draws the form on one page, within the margins and shrunk to fit them, and previews,
-        ''' prints or writes it to PrintFileName as PrintAction says.
+        ''' Draws the image of the form's client area on one page, within the margins and shrunk to
+        ''' fit them, and previews, prints or writes it to PrintFileName as PrintAction says.
         ''' </summary>
         Public Sub Print()
-            Using image As New Bitmap(Form.Width, Form.Height), document As New PrintDocument
-                Form.DrawToBitmap(image, New Rectangle(0, 0, image.Width, image.Height))
+            ' The image is taken from the screen, as the form shows there; DrawToBitmap leaves out
+            ' the child controls under Mono.
+            Dim bounds As Rectangle = Form.RectangleToScreen(Form.ClientRectangle)
+            Using image As New Bitmap(bounds.Width, bounds.Height), document As New PrintDocument
+                Using screen As Graphics = Graphics.FromImage(image)
+                    screen.CopyFromScreen(bounds.Location, Point.Empty, bounds.Size)
+                End Using
                 document.DocumentName = DocumentName
                 document.PrinterSettings = settings
                 document.DefaultPageSettings = settings.DefaultPageSettings
