@@ -15,7 +15,7 @@ if [ -n "$need" ]; then
 fi
 
 # Printing needs a printer: a PDF queue of CUPS stands in for it.
-running() { lpstat -r 2>/dev/null | grep -q "scheduler is running"; }
+running() { [ "$(lpstat -r 2>/dev/null)" = "scheduler is running" ]; }
 running || cupsd
 for i in $(seq 30); do running && break; sleep 0.5; done
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
