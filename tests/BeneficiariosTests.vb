@@ -1,15 +1,7 @@
 Public Class BeneficiariosTests
     Public Sub New()
         Reiniciar()
-        With Forms.Datosgen
-            .Show()
-            .fnactitular.Text = "15/03/1955"
-            .fid.Text = "01/06/2020"
-            .inipag.Text = "01/06/2020"
-            .sol.Text = "15/06/2020"
-            .foferta.Text = "01/07/2020"
-            .Proceso.Text = "15/07/2020"
-        End With
+        Capturar("3000000")
     End Sub
 
     <Fact>
