@@ -35,6 +35,8 @@ Friend Class Conyuge
 		
 		Dim dob As Date
 		
+		' Focus moving to Cancelar skips the check, so the form can be left without a date.
+		If ActiveControl Is Command2 Then Exit Sub
 		Try 
 			' CDate throws on empty or unparsable text, so leaving the field blank also shows the
 			' message and puts focus back.

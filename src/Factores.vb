@@ -108,7 +108,7 @@ Module Factores
         Dim AÑO = 2007
         Dim PM = 3034.2
         If Year(fid) < 2007 Then
-            Return ("La fecha de inicio de derecho no puede ser menor al 2007")
+            Throw New ArgumentException("La fecha de inicio de derecho no puede ser menor al 2007")
         Else
             ' The base guaranteed pension of July 2007 is brought forward to fid by INPC.
             Return PM * far(DateValue("01/07/2007"), fid)

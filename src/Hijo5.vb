@@ -20,6 +20,8 @@ Friend Class Hijo5
     End Sub
 
     Private Sub fnac_hi5_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fnac_hi5.Leave
+        ' Focus moving to Cancelar skips the check, so the form can be left without a date.
+        If ActiveControl Is Command2 Then Exit Sub
         Try
             fnac_hi5.Text = CStr(CDate(fnac_hi5.Text))
             fnac_hi5.Text = Format(fnac_hi5.Text, "short date")

@@ -24,6 +24,8 @@ Friend Class ascendiente2
 	
 	Private Sub fnac_as2_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fnac_as2.Leave
 		
+		' Focus moving to Cancelar skips the check, so the form can be left without a date.
+		If ActiveControl Is Command2 Then Exit Sub
 		Try
 			' CDate throws on text it cannot parse, including an empty field, so leaving the box
 			' blank also shows the error and returns focus here.

@@ -28,7 +28,7 @@ Module carga_txt
                 Next
 
                 While Not myp.EndOfData
-                    campos = myp.ReadLine.Split(New Char() {" "c})
+                    campos = myp.ReadLine.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
                     row = tab.NewRow
                     For x = 0 To campos.Length - 1
 
@@ -83,7 +83,7 @@ Module carga_txt
                 Next
 
                 While Not myp.EndOfData
-                    campos = myp.ReadLine.Split(New Char() {" "c})
+                    campos = myp.ReadLine.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
                     row = tab.NewRow
                     For x = 0 To campos.Length - 1
 

@@ -135,7 +135,7 @@ Module errores
             End If
             ' This rule applies only when fofert_rva is checked. A valuation date equal to the
             ' processing date passes.
-            rf = Datosgen.fofert_rva.Checked And CDate(Datosgen.F_val.Text) < CDate(Datosgen.Proceso.Text)
+            rf = Datosgen.fofert_rva.Checked AndAlso CDate(Datosgen.F_val.Text) < CDate(Datosgen.Proceso.Text)
             If rf Then
                 MENSAJE = "La fecha de valuación es anterior a la de proceso"
                 MsgBox(MENSAJE)
@@ -144,7 +144,10 @@ Module errores
                 Exit Function
             End If
         Catch ex As Exception
-            error_fechas = 0
+            ' Only a valuation date that is not a date gets here.
+            MsgBox("Ingresar informacion para todas las fechas")
+            Datosgen.Show()
+            error_fechas = 1
         End Try
     End Function
 
@@ -164,7 +167,7 @@ Module errores
             error_tasas = 1
             Exit Function
         End If
-        rf = CDbl(Datosgen.tasasub.Text) = 0
+        rf = CDbl(Datosgen.tasasub.Text) <= 0
         If rf Then
             MENSAJE = "La tasa de subsata debe ser mayor a cero"
             MsgBox(MENSAJE)
@@ -179,7 +182,7 @@ Module errores
                 error_tasas = 1
                 Exit Function
             End If
-            rf = CDbl(Datosgen.tasa_rp.Text) = 0
+            rf = CDbl(Datosgen.tasa_rp.Text) <= 0
             If rf Then
                 MENSAJE = "La tasa de RP debe ser mayor a cero"
                 MsgBox(MENSAJE)
@@ -673,7 +676,7 @@ Module errores
                 ' ones is left empty, those two are never compared with each other.
                 rf = .fnac_hi1.Text <> "" And Hijo2.fnac_hi2.Text <> ""
                 If rf Then
-                    rc = DateDiff(DateInterval.Day, CDate(Hijo1.fnac_hi1.Text), CDate(Hijo2.fnac_hi2.Text)) > 0
+                    rc = DateDiff(DateInterval.Day, CDate(Hijo1.fnac_hi1.Text), CDate(Hijo2.fnac_hi2.Text)) < 0
                     If rc Then
                         MENSAJE = "El orden para ingresar a los hijos debe ser por fecha de nacimiento descendentes, la fecha de nacimiento del segundo hijo es anterior que la del primero"
                         MsgBox(MENSAJE)
@@ -685,7 +688,7 @@ Module errores
             With Hijo2
                 rf = .fnac_hi2.Text <> "" And hijo3.fnac_hi3.Text <> ""
                 If rf Then
-                    rc = DateDiff(DateInterval.Day, CDate(Hijo2.fnac_hi2.Text), CDate(hijo3.fnac_hi3.Text)) > 0
+                    rc = DateDiff(DateInterval.Day, CDate(Hijo2.fnac_hi2.Text), CDate(hijo3.fnac_hi3.Text)) < 0
                     If rc Then
                         MENSAJE = "El orden para ingresar a los hijos debe ser por fecha de nacimiento descendentes, la fecha de nacimiento del tercer hijo es anterior que la del segundo"
                         MsgBox(MENSAJE)
@@ -697,7 +700,7 @@ Module errores
             With hijo3
                 rf = .fnac_hi3.Text <> "" And hijo4.fnac_hi4.Text <> ""
                 If rf Then
-                    rc = DateDiff(DateInterval.Day, CDate(hijo3.fnac_hi3.Text), CDate(hijo4.fnac_hi4.Text)) > 0
+                    rc = DateDiff(DateInterval.Day, CDate(hijo3.fnac_hi3.Text), CDate(hijo4.fnac_hi4.Text)) < 0
                     If rc Then
                         MENSAJE = "El orden para ingresar a los hijos debe ser por fecha de nacimiento descendentes, la fecha de nacimiento del cuarto hijo es anterior que la del tercero"
                         MsgBox(MENSAJE)
@@ -709,7 +712,7 @@ Module errores
             With hijo4
                 rf = .fnac_hi4.Text <> "" And Hijo5.fnac_hi5.Text <> ""
                 If rf Then
-                    rc = DateDiff(DateInterval.Day, CDate(hijo4.fnac_hi4.Text), CDate(Hijo5.fnac_hi5.Text)) > 0
+                    rc = DateDiff(DateInterval.Day, CDate(hijo4.fnac_hi4.Text), CDate(Hijo5.fnac_hi5.Text)) < 0
                     If rc Then
                         MENSAJE = "El orden para ingresar a los hijos debe ser por fecha de nacimiento descendentes, la fecha de nacimiento del quinto hijo es anterior que la del cuarto"
                         MsgBox(MENSAJE)
@@ -724,7 +727,7 @@ Module errores
             With ascendiente1
                 rf = .fnac_as1.Text <> "" And ascendiente2.fnac_as2.Text <> ""
                 If rf Then
-                    rc = DateDiff(DateInterval.Day, CDate(ascendiente1.fnac_as1.Text), CDate(ascendiente2.fnac_as2.Text)) > 0
+                    rc = DateDiff(DateInterval.Day, CDate(ascendiente1.fnac_as1.Text), CDate(ascendiente2.fnac_as2.Text)) < 0
                     If rc Then
                         MENSAJE = "El orden para ingresar a los ascendientes debe ser por fecha de nacimiento descendentes, la fecha de nacimiento del segundo ascendiente es anterior que la del primero"
                         MsgBox(MENSAJE)

@@ -25,6 +25,8 @@ Friend Class hijo3
 	End Sub
 	
 	Private Sub fnac_hi3_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fnac_hi3.Leave
+		' Focus moving to Cancelar skips the check, so the form can be left without a date.
+		If ActiveControl Is Command2 Then Exit Sub
 		Try 
 			' CDate follows the current culture and throws on blank or unrecognized text, so an
 			' empty field also gets the message.

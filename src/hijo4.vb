@@ -31,6 +31,8 @@ Friend Class hijo4
 	End Sub
 	
 	Private Sub fnac_hi4_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fnac_hi4.Leave
+		' Focus moving to Cancelar skips the check, so the form can be left without a date.
+		If ActiveControl Is Command2 Then Exit Sub
 		Try
 			' CDate throws on empty or unparsable text, so the catch reports it and returns focus
 			' to the field.

@@ -1034,10 +1034,9 @@ Module primas
             Next
             If edadt() <= 110 Then
                 For i = 1 To proctothi
-                    ' Starts at the year the child reaches 25. The upper limit is 110 minus the
-                    ' first child's age for every i, and the loop is empty when the start exceeds
-                    ' it.
-                    For j = maxaddage(i) To 110 - edad_hi1()
+                    ' Starts at the year the child reaches 25. The upper limit is 110 minus that
+                    ' child's own age, and the loop is empty when the start exceeds it.
+                    For j = maxaddage(i) To 110 - qxhi(i)
                         For caux2 = 0 To proctothi
                             pbsih1(i) = pbsih1(i) + kphijos_psih(j, caux2, i) * (1 + tasac()) ^ (-j) * Ax2(i)
                         Next caux2

@@ -56,6 +56,20 @@ Public Class BeneficiariosTests
     End Sub
 
     <Fact>
+    Public Sub Cancelar_deja_el_conyuge_sin_fecha()
+        Forms.Datosgen.Pensionado_con_conyuge.Checked = True
+        Forms.Datosgen.beneficiarios.PerformClick()
+        With Forms.Conyuge
+            .fnac_con.Select()
+            Assert.Equal({"Fecha inválida"}, Mensajes(Sub() .BOTON_CON.Select()))
+            Assert.Empty(Mensajes(Sub() .Command2.Select()))
+            .Command2.PerformClick()
+            Assert.False(.Visible)
+            Assert.True(Forms.Datosgen.Enabled)
+        End With
+    End Sub
+
+    <Fact>
     Public Sub Dos_ascendientes()
         Forms.Datosgen.Pensionado_con_ascendientes.Checked = True
         Forms.Datosgen.beneficiarios.PerformClick()

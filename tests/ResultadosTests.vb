@@ -11,7 +11,9 @@ Public Class ResultadosTests
         Forms.Conyuge.fnac_con.Text = "20/05/1958"
         Forms.Conyuge.BOTON_CON.PerformClick()
         Forms.Hijo1.fnac_hi1.Text = "10/02/2005"
-        Forms.Hijo1.Command1.PerformClick()
+        Forms.Hijo1.Command3.PerformClick()
+        Forms.Hijo2.fnac_hi2.Text = "10/02/2008"
+        Forms.Hijo2.Command1.PerformClick()
         Assert.Empty(Calcular())
         With Forms.Resultados_rv
             Assert.True(.Visible)
@@ -19,7 +21,7 @@ Public Class ResultadosTests
             Assert.Equal("VEJEZ", .titulo.Text)
             Assert.Equal(Numero(.res_pbrcv) + Numero(.pbrcvss) + Numero(.pbsihss), Numero(.pbrcvt))
             Assert.True(Numero(.pbrcvss) > 0 And Numero(.pbsihss) > 0)
-            Assert.Equal(Math.Round(Numero(.pnrcvt) * 1.02D + Numero(.vp), 2), Numero(.mc), 0)
+            Assert.InRange(Numero(.mc) - Math.Round(Numero(.pnrcvt) * 1.02D + Numero(.vp), 2), -0.01D, 0.01D)
             Assert.Equal(3000000D - Numero(.mc), Numero(.ci_excedente))
             Assert.True(Numero(.renta_mc) > 0)
             Assert.True(Numero(.far) > 0 And Numero(.fi) > 0 And Numero(.facbi) > 0)

@@ -23,6 +23,9 @@ Public Class RevisionTests
     Public Sub El_orden_de_las_fechas()
         Salir_de(Forms.Datosgen.inipag, "01/05/2020")
         Detiene("La fecha de de inicio de pago es anterior a la de inicio de derecho")
+        Salir_de(Forms.Datosgen.inipag, "01/06/2020")
+        Forms.Datosgen.fofert_rva.Checked = True
+        Detiene("Ingresar informacion para todas las fechas")
     End Sub
 
     <Fact>
@@ -47,9 +50,16 @@ Public Class RevisionTests
     End Sub
 
     <Fact>
-    Public Sub Los_hijos_fuera_de_orden()
-        Hijos("10/02/2005", "10/02/2008")
+    Public Sub Los_hijos_y_los_ascendientes_fuera_de_orden()
+        Hijos("10/02/2008", "10/02/2005")
         Detiene("El orden para ingresar a los hijos debe ser por fecha de nacimiento descendentes, la fecha de nacimiento del segundo hijo es anterior que la del primero")
+        Forms.Datosgen.Pensionado_con_ascendientes.Checked = True
+        Forms.Datosgen.beneficiarios.PerformClick()
+        Forms.ascendiente1.fnac_as1.Text = "01/01/1935"
+        Forms.ascendiente1.Command3.PerformClick()
+        Forms.ascendiente2.fnac_as2.Text = "01/01/1933"
+        Forms.ascendiente2.Command1.PerformClick()
+        Detiene("El orden para ingresar a los ascendientes debe ser por fecha de nacimiento descendentes, la fecha de nacimiento del segundo ascendiente es anterior que la del primero")
     End Sub
 
     <Fact>
