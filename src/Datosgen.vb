@@ -8,6 +8,7 @@ Friend Class Datosgen
     End Sub
 
     Private Sub aportaciones_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles aportaciones.Leave
+        If ActiveControl Is Salir Then Exit Sub
         Try
             ' For example, 1234567.5 becomes "1,234,567.50". On a parse failure, focus returns to
             ' the box so the value can be corrected.
@@ -65,6 +66,7 @@ Friend Class Datosgen
     End Sub
 
     Private Sub cuenta_individual_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cuenta_individual.Leave
+        If ActiveControl Is Salir Then Exit Sub
         Try
             cuenta_individual.Text = Format(CDec(cuenta_individual.Text), "###,###,###,##0.00")
         Catch
@@ -74,6 +76,7 @@ Friend Class Datosgen
     End Sub
 
     Private Sub FOVISSSTE_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FOVISSSTE.Leave
+        If ActiveControl Is Salir Then Exit Sub
         Try
             FOVISSSTE.Text = Format(CDec(FOVISSSTE.Text), "###,###,###,##0.00")
         Catch
@@ -186,6 +189,7 @@ Friend Class Datosgen
 
     Private Sub sar92_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sar92.Leave
 
+        If ActiveControl Is Salir Then Exit Sub
         Try
             sar92.Text = Format(CDec(sar92.Text), "###,###,###,##0.00")
         Catch
@@ -271,6 +275,7 @@ Friend Class Datosgen
     End Sub
 
     Private Sub tasasub_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tasasub.Leave
+        If ActiveControl Is Salir Then Exit Sub
         Try
             ' Unchecked keeps two decimals and restores the narrow box, so 5.5 becomes "5.50".
             ' Checked keeps six decimals, so 5.5 becomes "5.500000".
@@ -289,6 +294,7 @@ Friend Class Datosgen
     End Sub
 
     Private Sub tasa_rp_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tasa_rp.Leave
+        If ActiveControl Is Salir Then Exit Sub
         Try
             tasa_rp.Text = Format(CDec(tasa_rp.Text), "##0.00")
         Catch
@@ -299,6 +305,7 @@ Friend Class Datosgen
     End Sub
 
     Private Sub añoscotizados_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles añoscotizados.Leave
+        If ActiveControl Is Salir Then Exit Sub
         Try
             ' The value is rounded to a whole number, so 25.6 becomes "26".
             añoscotizados.Text = Format(CDec(añoscotizados.Text), "##")
@@ -311,6 +318,7 @@ Friend Class Datosgen
     End Sub
 
     Private Sub fid_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fid.Leave
+        If ActiveControl Is Salir Then Exit Sub
         Try
             ' CDate parses with the current culture, and text that does not parse throws into the
             ' Catch.
@@ -323,6 +331,7 @@ Friend Class Datosgen
     End Sub
 
     Private Sub fnactitular_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fnactitular.Leave
+        If ActiveControl Is Salir Then Exit Sub
         Try
             fnactitular.Text = CDate(fnactitular.Text)
             fnactitular.Text = Format(fnactitular.Text, "short date")
@@ -333,6 +342,7 @@ Friend Class Datosgen
     End Sub
 
     Private Sub foferta_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles foferta.Leave
+        If ActiveControl Is Salir Then Exit Sub
         Try
             foferta.Text = CDate(foferta.Text)
             foferta.Text = Format(foferta.Text, "short date")
@@ -343,6 +353,7 @@ Friend Class Datosgen
     End Sub
 
     Private Sub inipag_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles inipag.Leave
+        If ActiveControl Is Salir Then Exit Sub
         Try
             inipag.Text = CDate(inipag.Text)
             inipag.Text = Format(inipag.Text, "short date")
@@ -353,6 +364,7 @@ Friend Class Datosgen
     End Sub
 
     Private Sub Proceso_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Proceso.Leave
+        If ActiveControl Is Salir Then Exit Sub
         Try
             Proceso.Text = CDate(Proceso.Text)
             Proceso.Text = Format(Proceso.Text, "short date")
@@ -363,6 +375,7 @@ Friend Class Datosgen
     End Sub
 
     Private Sub sol_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sol.Leave
+        If ActiveControl Is Salir Then Exit Sub
         Try
             sol.Text = CDate(sol.Text)
             sol.Text = Format(sol.Text, "short date")
@@ -395,6 +408,7 @@ Friend Class Datosgen
     End Sub
 
     Private Sub f_val_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles F_val.Leave
+        If ActiveControl Is Salir Then Exit Sub
         Try
             F_val.Text = CDate(F_val.Text)
             F_val.Text = Format(F_val.Text, "short date")

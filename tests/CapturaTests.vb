@@ -26,6 +26,9 @@ Public Class CapturaTests
             .aportaciones.Text = "0"
             Assert.Equal({"Fecha inválida"}, Mensajes(Sub() Salir_de(.Proceso, "31/02/2020")))
             Assert.Same(.Proceso, .ActiveControl)
+            Assert.Empty(Mensajes(Sub() .Salir.Select()))
+            .Salir.PerformClick()
+            Assert.False(.Visible)
         End With
     End Sub
 
