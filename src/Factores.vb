@@ -170,7 +170,7 @@ Module Factores
     End Function
 
 
-    Public Function PV_Renamed(ByRef fid As Date, ByRef FSOL As Date, ByRef FPAGO As Date, ByRef FRES As Date, ByRef PENSIÓN As Double, ByRef AGUINALDO As Double) As Double
+    Public Function PV(ByRef fid As Date, ByRef FSOL As Date, ByRef FPAGO As Date, ByRef FRES As Date, ByRef PENSIÓN As Double, ByRef AGUINALDO As Double) As Double
         Dim DDG As Double
         Dim inc As Double
         Dim PRIE As Double
@@ -275,9 +275,9 @@ Module Factores
         Dim TIPO_SEGURO As String
         TIPO_SEGURO = TS
         RI = ci
-        ' Pension 1 and aguinaldo 0 make PV_Renamed give the value of one peso of monthly pension,
+        ' Pension 1 and aguinaldo 0 make PV give the value of one peso of monthly pension,
         ' so PSDSMXPF is a cost per peso.
-        PSDSMXPF = (Val(Resultados_rv.pbrcvt.Text) * fi(CDate(Datosgen.Proceso.Text))) * facbi(CDate(Datosgen.Proceso.Text)) * 1.02 + PV_Renamed(CDate(Datosgen.fid.Text), CDate(Datosgen.sol.Text), CDate(Datosgen.inipag.Text), CDate(Datosgen.Proceso.Text), 1, 0)
+        PSDSMXPF = (Val(Resultados_rv.pbrcvt.Text) * fi(CDate(Datosgen.Proceso.Text))) * facbi(CDate(Datosgen.Proceso.Text)) * 1.02 + PV(CDate(Datosgen.fid.Text), CDate(Datosgen.sol.Text), CDate(Datosgen.inipag.Text), CDate(Datosgen.Proceso.Text), 1, 0)
         PGARFE = Math.Round(Math.Round(pg(CDate(Datosgen.Proceso.Text)), 2) * 1.3, 2) / 1.3
         RM = Math.Round(RI / (PSDSMXPF * PGARFE), 9)
 

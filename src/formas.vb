@@ -60,14 +60,14 @@ Module formas
         Resultados_rv.pp.Text = Format(CDec(Math.Round(CDbl(Resultados_rv.prp.Text) / Factores.far(CDate(Datosgen.fid.Text), CDate(Datosgen.Proceso.Text)), 2)), "###,###,###,##0.00")
         Resultados_rv.pexe.Text = Format(CDec(Datosgen.excedente.Text), "###,###,###,##0.00")
         If Datosgen.RV.Checked = True Then
-            Resultados_rv.vp.Text = Format(Math.Round(CDec(Factores.PV_Renamed(Datosgen.fid.Text, Datosgen.sol.Text, Datosgen.inipag.Text, Datosgen.Proceso.Text, 1, 0) * CDec(Resultados_rv.renta_mc.Text)), 2), "###,###,###,##0.00")
+            Resultados_rv.vp.Text = Format(Math.Round(CDec(Factores.PV(Datosgen.fid.Text, Datosgen.sol.Text, Datosgen.inipag.Text, Datosgen.Proceso.Text, 1, 0) * CDec(Resultados_rv.renta_mc.Text)), 2), "###,###,###,##0.00")
         Else
             Resultados_rv.vp.Text = CStr(0)
         End If
         ' Payments from fid to inipag are only valued when the start date is after fid. Otherwise
         ' the field is "0".
         If CDate(Datosgen.fid.Text) < CDate(Datosgen.inipag.Text) And Datosgen.RV.Checked Then
-            Resultados_rv.ppp.Text = Format(Math.Round(CDec(Factores.PV_Renamed(Datosgen.fid.Text, Datosgen.sol.Text, Datosgen.fid.Text, Datosgen.inipag.Text, 1, 0) * CDec(Resultados_rv.renta_mc.Text)), 2), "###,###,###,##0.00")
+            Resultados_rv.ppp.Text = Format(Math.Round(CDec(Factores.PV(Datosgen.fid.Text, Datosgen.sol.Text, Datosgen.fid.Text, Datosgen.inipag.Text, 1, 0) * CDec(Resultados_rv.renta_mc.Text)), 2), "###,###,###,##0.00")
         Else
             Resultados_rv.ppp.Text = CStr(0)
         End If
@@ -133,7 +133,7 @@ Module formas
         pbrcve = (CDec(Resultados_rv.pbrcvt.Text) * CDec(Resultados_rv.fi.Text) * CDec(Resultados_rv.facbi.Text))
         ' The minimum pension pg at the process date is rounded to cents before any use.
         pn = Math.Round(Factores.pg(CDate(Datosgen.Proceso.Text)), 2)
-        p = Factores.PV_Renamed(Datosgen.fid.Text, Datosgen.sol.Text, Datosgen.inipag.Text, Datosgen.Proceso.Text, 1, 0)
+        p = Factores.PV(Datosgen.fid.Text, Datosgen.sol.Text, Datosgen.inipag.Text, Datosgen.Proceso.Text, 1, 0)
         VP = CDec(p)
         If Datosgen.RV.Checked = True Then
             If Datosgen.Retiro.Checked = True Then

@@ -1627,18 +1627,18 @@ Module tablas
             m = AÑO - 2009
         End If
         Dim e As Short
-        Dim c As Boolean
-        Dim h As Boolean
+        Dim hombres As Boolean
+        Dim mujeres As Boolean
         ' Annual improvement fractions by age. Column 1 serves EMSSAH-09 and EMSSAH-CMG-09, and
         ' column 2 serves EMSSAM-09 and EMSSAM-CMG-09. Column 0 is never written and stays 0.
         Dim q_m(0 To 110, 0 To 2) As Double
-        c = (tabla_mortalidad = "EMSSAH-09") Or (tabla_mortalidad = "EMSSAH-CMG-09")
-        h = (tabla_mortalidad = "EMSSAM-09") Or (tabla_mortalidad = "EMSSAM-CMG-09")
+        hombres = (tabla_mortalidad = "EMSSAH-09") Or (tabla_mortalidad = "EMSSAH-CMG-09")
+        mujeres = (tabla_mortalidad = "EMSSAM-09") Or (tabla_mortalidad = "EMSSAM-CMG-09")
         ' Any other code, including the invalidity, pensioner, EISS-97 and similar tables, makes
         ' Switch return Nothing, so e = 0. Column 0 holds zeros, the factor becomes (1 − 0)^(k +
         ' m) = 1, and those tables come back exactly as qrx gives them, whatever the year. The CMG
         ' and non-CMG variants share one improvement column.
-        e = Switch(c, 1, h, 2)
+        e = Switch(hombres, 1, mujeres, 2)
 
         ' Each fraction lies between 0 and 1, so 1 − q_m is positive and the power is always
         ' defined. A larger fraction means a faster yearly fall in the rate at that age.
