@@ -13,7 +13,7 @@ Module Factores
         Dim b As Double
         ' Year and month are joined without padding, e.g. 2020 and 3 give "20203"; the first match
         ' in the file wins.
-        U = Val(AÑO) & Val(MES)
+        U = AÑO & MES
         n = Len(U)
         a = InStr(1, sData, U)
         FileClose(1)
@@ -24,7 +24,7 @@ Module Factores
             ' yields 0.
             b = Mid(sData, a + n + 1, 8)
         End If
-        Return b * 1.0
+        Return b
     End Function
 
     'FUNCION QUE EXTRAE EL FACTOR INPC DE UNA FECHA DETERMINADA
@@ -35,7 +35,7 @@ Module Factores
         Dim n As Integer
         Dim a As Integer
         Dim b As Double
-        U = Val(AÑO)
+        U = AÑO
         n = Len(U)
         a = InStr(1, sData, U)
         FileClose(1)
@@ -45,7 +45,7 @@ Module Factores
             ' The 7-character value starts one separator character after the year.
             b = Mid(sData, a + n + 1, 7)
         End If
-        Return b * 1.0
+        Return b
     End Function
     'FUNCION QUE CALCULA EL FACTOR DE ACTUALIZACION(FAR) 
     'ENTRE 2 FECHAS(desde la mas antigua hasta aquella que sirve de referencia)
@@ -53,8 +53,8 @@ Module Factores
         Dim FECHA1 As Date
         Dim fi As Date
         Dim fr As Date
-        fi = Convert.ToDateTime(fid)
-        fr = Convert.ToDateTime(FRES)
+        fi = fid
+        fr = FRES
         ' Dates are rebuilt as "day/month/year" text, so parsing relies on a day-first culture.
         FECHA1 = DateValue(Day(fi) & "/" & Month(fi) & "/" & Year(fi))
         Dim FECHA2 As Date = DateValue(Day(fr) & "/" & Month(fr) & "/" & Year(fr))
@@ -107,7 +107,7 @@ Module Factores
     Public Function pg(ByRef fid As Date) As Double
         Dim AÑO = 2007
         Dim PM = 3034.2
-        If Year(fid) < 2007 Then
+        If Year(fid) < AÑO Then
             Throw New ArgumentException("La fecha de inicio de derecho no puede ser menor al 2007")
         Else
             ' The base guaranteed pension of July 2007 is brought forward to fid by INPC.
@@ -172,7 +172,6 @@ Module Factores
 
     Public Function PV(ByRef fid As Date, ByRef FSOL As Date, ByRef FPAGO As Date, ByRef FRES As Date, ByRef PENSIÓN As Double, ByRef AGUINALDO As Double) As Double
         Dim DDG As Double
-        Dim inc As Double
         Dim PRIE As Double
         Dim PRI(15) As Double
         Dim f(15) As Date
@@ -272,8 +271,6 @@ Module Factores
     End Function
     Public Function renta_cjmc(ByVal TS As String) As Double
         Dim RI, RM, RR, PSDSMXPF, PGARFE, PGAR, RENTA As Double
-        Dim TIPO_SEGURO As String
-        TIPO_SEGURO = TS
         RI = ci
         ' Pension 1 and aguinaldo 0 make PV give the value of one peso of monthly pension,
         ' so PSDSMXPF is a cost per peso.

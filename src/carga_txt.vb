@@ -8,7 +8,6 @@ Module carga_txt
 
         Dim tab As New DataTable("MyTable")
         Dim row As DataRow
-        tab = New DataTable("MyTable")
         ' The grid is cleared before the file is opened, so a missing or unreadable file leaves it
         ' empty.
         parametros.DataGridView2.Rows.Clear()
@@ -24,7 +23,7 @@ Module carga_txt
                 ' shows its message.
                 campos = myp.ReadLine.Split(New Char() {" "c})
                 For x = 0 To campos.Length - 1
-                    tab.Columns.Add(New DataColumn(campos(x).ToString()))
+                    tab.Columns.Add(New DataColumn(campos(x)))
                 Next
 
                 While Not myp.EndOfData
@@ -35,7 +34,7 @@ Module carga_txt
                         ' A data line with more fields than the header has columns throws here.
                         ' The catch then shows the missing-file message, and rows added before
                         ' that stay in the grid.
-                        row(x) = campos(x).ToString()
+                        row(x) = campos(x)
 
 
                         y = Len(row(x))
@@ -63,14 +62,11 @@ Module carga_txt
     ''' same header, clearing and error rules as c_inpc.
     ''' </summary>
     Sub c_udi()
-        Dim year As String
         Dim tam_c As Integer
         Dim tab As New DataTable("MyTable")
         Dim row As DataRow
-        tab = New DataTable("MyTable")
         parametros.DataGridView1.Rows.Clear()
         Dim x As Integer
-        Dim y As Integer
         Dim campos() As String
 
         Try
@@ -79,7 +75,7 @@ Module carga_txt
             Using myp As New Microsoft.VisualBasic.FileIO.TextFieldParser("C:\SCMC\UDI.txt")
                 campos = myp.ReadLine.Split(New Char() {" "c})
                 For x = 0 To campos.Length - 1
-                    tab.Columns.Add(New DataColumn(campos(x).ToString()))
+                    tab.Columns.Add(New DataColumn(campos(x)))
                 Next
 
                 While Not myp.EndOfData
@@ -87,19 +83,14 @@ Module carga_txt
                     row = tab.NewRow
                     For x = 0 To campos.Length - 1
 
-                        row(x) = campos(x).ToString()
-
-
-                        y = Len(row(x))
+                        row(x) = campos(x)
 
 
                         ' The second column is one or two characters long, depending on whether
                         ' character 6 is the comma.
                         If Mid(row(x), 6, 1) = "," Then
-                            year = Mid(row(x), 5, 1)
                             tam_c = 1
                         Else
-                            year = Mid(row(x), 5, 2)
                             tam_c = 2
                         End If
 

@@ -746,7 +746,6 @@ Module errores
     ''' otherwise.
     ''' </summary>
     Function error_compfam() As Short
-        Dim MENSAJE As String
         Dim rc As Boolean
         Dim edades_hi(5) As Integer
         Dim con(1) As Integer
@@ -856,7 +855,6 @@ Module errores
     ''' are usable. Each message tells the user to update the parameters.
     ''' </summary>
     Function error_factores() As Short
-        Dim MENSAJE As String
         Dim rc As Boolean
         ' A finite nonzero result divided by itself is exactly 1, while a zero, NaN or infinite
         ' result gives NaN and trips this test. This is how a lookup that yields no usable factor

@@ -62,14 +62,14 @@ Module formas
         If Datosgen.RV.Checked = True Then
             Resultados_rv.vp.Text = Format(Math.Round(CDec(Factores.PV(Datosgen.fid.Text, Datosgen.sol.Text, Datosgen.inipag.Text, Datosgen.Proceso.Text, 1, 0) * CDec(Resultados_rv.renta_mc.Text)), 2), "###,###,###,##0.00")
         Else
-            Resultados_rv.vp.Text = CStr(0)
+            Resultados_rv.vp.Text = "0"
         End If
         ' Payments from fid to inipag are only valued when the start date is after fid. Otherwise
         ' the field is "0".
         If CDate(Datosgen.fid.Text) < CDate(Datosgen.inipag.Text) And Datosgen.RV.Checked Then
             Resultados_rv.ppp.Text = Format(Math.Round(CDec(Factores.PV(Datosgen.fid.Text, Datosgen.sol.Text, Datosgen.fid.Text, Datosgen.inipag.Text, 1, 0) * CDec(Resultados_rv.renta_mc.Text)), 2), "###,###,###,##0.00")
         Else
-            Resultados_rv.ppp.Text = CStr(0)
+            Resultados_rv.ppp.Text = "0"
         End If
         Dim pbrcvefec As Double
         Dim pbrcvsefec As Double
@@ -112,7 +112,7 @@ Module formas
             Resultados_rv.t_rp.Visible = False
             Resultados_rv.t_urv.Visible = False
             Resultados_rv.t_mrp.Visible = False
-            Resultados_rv.m_rp.Text = CStr(0)
+            Resultados_rv.m_rp.Text = "0"
             Resultados_rv.m_rp.Visible = False
         End If
         ' The surplus is the individual account minus SAR 92, FOVISSSTE, voluntary contributions,

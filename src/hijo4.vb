@@ -1,4 +1,3 @@
-Imports VB = Microsoft.VisualBasic
 Friend Class hijo4
 	Inherits System.Windows.Forms.Form
 	

@@ -106,7 +106,7 @@ Module primas
         ElseIf Datosgen.fofert_rva.Checked = True Then
             Dim val_ng As Integer
             'Copiar la fecha de valuación y la fecha de proceso.
-            val_ng = 2009 + Year(vig_f) - 2009
+            val_ng = Year(vig_f)
             val_fp = Datosgen.F_val.Text
             fproceso = Datosgen.Proceso.Text
             Dim edad_val As Integer
